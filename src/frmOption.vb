@@ -183,9 +183,12 @@ Public Class frmOption
                 End If
             End If
 
-            ' EndEdit pushes pending bound values into the row before Update writes them. If
-            ' either call throws, the catch below leaves the form open and myTextChange stays
-            ' True.
+            ' The bindings and EndEdit push pending bound values into the row before Update writes
+            ' them (Mono's EndEdit alone does not). If any call throws, the catch below leaves the
+            ' form open and myTextChange stays True.
+            For Each myBinding As Binding In TblOptionBindingSource.CurrencyManager.Bindings
+                myBinding.WriteValue()
+            Next
             TblOptionBindingSource.EndEdit()
             TblOptionTableAdapter.Update(MyPNDBDataSet.tblOption)
 

@@ -37,6 +37,8 @@ Public Class frmTagEdit
     Private Sub frmTagEdit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Textboxを空白に
         tbxTagSortKey.DataBindings("Text").NullValue = String.Empty
+        ' Mono does not parse the empty text back to Null by itself, and would refuse to close.
+        AddHandler tbxTagSortKey.DataBindings("Text").Parse, Sub(s As Object, ev As ConvertEventArgs) If CStr(ev.Value) = "" Then ev.Value = DBNull.Value
 
         'データベース接続文字列設定
         Me.TblOptionTableAdapter.Connection.ConnectionString = myConStr
@@ -194,13 +196,17 @@ Public Class frmTagEdit
             End If
         End If
 
-        ' The name must be in the bound box before EndEdit, so that the binding pushes it into the
-        ' row.
+        ' The name must be in the bound box before the save below, so that the binding pushes it
+        ' into the row.
         tbxTagName.Text = tbxTagNameEdit.Text
 
         '保存
         Try
-            ' If this fails, the form stays open and myTextChange stays True.
+            ' If this fails, the form stays open and myTextChange stays True. Each binding writes
+            ' its box into the row first, because Mono's EndEdit does not.
+            For Each myBinding As Binding In Me.TblTagBindingSource.CurrencyManager.Bindings
+                myBinding.WriteValue()
+            Next
             Me.TblTagBindingSource.EndEdit()
             Me.TblTagTableAdapter.Update(Me.MyPNDBDataSet.tblTag)
             myTagMasterEdit = True  'タグマスターが編集された。

@@ -459,13 +459,7 @@ Namespace myPNDBDataSetUtil
         '''Return true if we are in Runtime. 
         '''</summary>
         Public Shared Function IsRunTime() As Boolean
-            Dim currentAssembly As Global.System.Reflection.Assembly = GetType(Integer).Assembly
-            If ((Not (currentAssembly) Is Nothing)  _
-                        AndAlso currentAssembly.FullName.ToUpper.EndsWith("969DB8053D3322AC")) Then
-                Return true
-            Else
-                Return false
-            End If
+            Return (Global.System.ComponentModel.LicenseManager.UsageMode = Global.System.ComponentModel.LicenseUsageMode.Runtime)
         End Function
     End Class
 End Namespace
