@@ -1,9 +1,9 @@
 ''' <summary>Totals, opened as the main window opens it, with the list's filter in Tag.</summary>
 Public Class TotalTests
 
-    Private Shared Function Total(ByVal where As String, ByVal field As String, ByVal methods() As String, _
-                                  Optional ByVal line As Integer = 0, Optional ByVal before As String = "", _
-                                  Optional ByVal after As String = "") As List(Of String)
+    Friend Shared Function Total(ByVal where As String, ByVal field As String, ByVal methods() As String, _
+                                 Optional ByVal line As Integer = 0, Optional ByVal before As String = "", _
+                                 Optional ByVal after As String = "") As List(Of String)
         Dim results As New List(Of String)
         Dim f As New frmTotal()
         f.Tag = where
