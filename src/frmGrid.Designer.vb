@@ -366,7 +366,7 @@ Partial Class frmGrid
         Me.lblBunrui.Size = New System.Drawing.Size(51, 19)
         Me.lblBunrui.TabIndex = 2
         Me.lblBunrui.Text = "タグ"
-        Me.lblBunrui.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.lblBunrui.TextAlign = System.Drawing.ContentAlignment.TopLeft
         '
         'frmGrid
         '

@@ -169,6 +169,8 @@ Public Class frmGrid
         Call myOptionSettei()
 
         Call TblTagTableAdapter.FillBySort(MyPNDBDataSet.tblTag)
+        ' Mono's combo does not follow the binding source to its first row after the fill.
+        cbxTagSelect.SelectedIndex = TblTagBindingSource.Position
 
         If myPNDBDataSetUtil.DesignerUtil.IsRunTime() = True Then
             Call TblPNDBTableAdapter.FillByGridAll(MyPNDBDataSet.tblPNDB)
@@ -204,9 +206,9 @@ Public Class frmGrid
 
             'データグリッドテーブルスタイルの設定-----------------------------------------------
             myDataStyle = New DataGridTableStyle()
-            ' The style applies only because its MappingName matches the tblPNDB table the binding
-            ' source exposes.
-            myDataStyle.MappingName = "tblPNDB"
+            ' The style applies only because its MappingName matches the list name the binding
+            ' source exposes: tblPNDB on the device, the row type name under Mono.
+            myDataStyle.MappingName = CType(TblPNDBBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
 
             'ID列------------------------------------------------------
             myTextColumnStyle = New DataGridTextBoxColumn()
@@ -1104,7 +1106,7 @@ Public Class frmGrid
         Dim searchPosition As Integer
         Dim myPosiStr As String
 
-        If TblPNDBDataGrid.VisibleRowCount = 0 Then
+        If TblPNDBBindingSource.Count = 0 Then
             '表示可能な行が存在しない場合
             '閲覧対象が無い場合
             MsgBox("表示するデータがありません。", vbOKOnly + vbExclamation)
@@ -1191,7 +1193,7 @@ Public Class frmGrid
         Dim searchPosition As Integer
         Dim myPosiStr As String
 
-        If TblPNDBDataGrid.VisibleRowCount = 0 Then
+        If TblPNDBBindingSource.Count = 0 Then
             '表示可能な行が存在しない場合
             '修正対象が無い場合
             MsgBox("修正するデータがありません。", vbOKOnly + vbExclamation)
@@ -1341,7 +1343,7 @@ Public Class frmGrid
     ''' </summary>
     Private Sub mnuDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDel.Click
 
-        If TblPNDBDataGrid.VisibleRowCount = 0 Then
+        If TblPNDBBindingSource.Count = 0 Then
             '表示可能な行が存在しない場合
             '削除対象が無い場合
             MsgBox("削除するデータがありません。", vbOKOnly + vbExclamation)
@@ -1513,7 +1515,7 @@ Public Class frmGrid
         Dim myEngine As SqlServerCe.SqlCeEngine
         Dim myEx As Exception
 
-        If TblPNDBDataGrid.VisibleRowCount = 0 Then
+        If TblPNDBBindingSource.Count = 0 Then
             '表示可能な行が存在しない場合
             'すべて削除対象がない場合
             MsgBox("削除するデータがありません。", vbOKOnly + vbExclamation)
@@ -1559,7 +1561,7 @@ Public Class frmGrid
         Dim myEngine As SqlServerCe.SqlCeEngine
         Dim myEx As Exception
 
-        If TblPNDBDataGrid.VisibleRowCount = 0 Then
+        If TblPNDBBindingSource.Count = 0 Then
             '表示可能な行が存在しない場合
             '置換対象が無い場合
             MsgBox("置換するデータがありません。", vbOKOnly + vbExclamation)
@@ -1661,7 +1663,7 @@ Public Class frmGrid
 
         Dim frmTotalX As frmTotal
 
-        If TblPNDBDataGrid.VisibleRowCount = 0 Then
+        If TblPNDBBindingSource.Count = 0 Then
             '表示可能な行が存在しない場合
             '処理対象が無い場合
             MsgBox("集計するデータがありません。", vbOKOnly + vbExclamation)

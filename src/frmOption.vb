@@ -330,7 +330,7 @@ Public Class frmOption
         Dim Title3Width As Integer = 0
 
         Dim myCS As DataGridColumnStyle
-        For Each myCS In frmGrid.TblPNDBDataGrid.TableStyles("tblPNDB").GridColumnStyles
+        For Each myCS In frmGrid.TblPNDBDataGrid.TableStyles(0).GridColumnStyles
             Select Case myCS.MappingName
                 Case "DateTime1"
                     Title1Width = myCS.Width
@@ -362,7 +362,7 @@ Public Class frmOption
         Dim Title8Width As Integer = 0
 
         Dim myCS As DataGridColumnStyle
-        For Each myCS In frmGrid.TblPNDBDataGrid.TableStyles("tblPNDB").GridColumnStyles
+        For Each myCS In frmGrid.TblPNDBDataGrid.TableStyles(0).GridColumnStyles
             Select Case myCS.MappingName
                 Case "Title1"
                     Title1Width = myCS.Width

@@ -57,7 +57,7 @@ Public Class frmTagGrid
 
     Private Sub mnuEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TblTagDataGrid.DoubleClick, mnuEdit.Click
 
-        If Me.TblTagDataGrid.VisibleRowCount = 0 Then
+        If Me.TblTagBindingSource.Count = 0 Then
             MsgBox("修正するデータがありません。", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
@@ -128,7 +128,7 @@ Public Class frmTagGrid
 
     Private Sub mnuDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDel.Click
 
-        If Me.TblTagDataGrid.VisibleRowCount = 0 Then
+        If Me.TblTagBindingSource.Count = 0 Then
             MsgBox("削除するデータがありません。")
             Exit Sub
         End If
@@ -173,7 +173,7 @@ Public Class frmTagGrid
 
     Private Sub mnuDelAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDelAll.Click
 
-        If Me.TblTagDataGrid.VisibleRowCount = 0 Then
+        If Me.TblTagBindingSource.Count = 0 Then
             MessageBox.Show("削除するタグがありません。")
             Exit Sub
         End If

@@ -32,14 +32,14 @@ Public Class frmView
 
     ''' <summary>
     ''' This overload passes an Integer array as lParam and is used only once, in frmView_Load. The
-    ''' Declare below takes an IntPtr and returns Integer.
+    ''' overload below takes an IntPtr and returns Integer.
     ''' </summary>
-    <DllImport("coredll.dll")> _
     Public Shared Function SendMessage( _
     ByVal hWnd As IntPtr, _
     ByVal msg As Integer, _
     ByVal wParam As Integer, _
     ByVal lParam() As Integer) As IntPtr
+        Return New IntPtr(Coredll.SendMessage(hWnd, msg, wParam, lParam))
     End Function
 
     ''' <summary>
@@ -47,11 +47,13 @@ Public Class frmView
     ''' depends on the box width and font at the time of the call.
     ''' </summary>
     Private Const EM_GETLINECOUNT As Integer = &HBA
-    Private Declare Function SendMessage Lib "coredll.dll" ( _
+    Private Shared Function SendMessage( _
     ByVal hWnd As IntPtr, _
     ByVal Msg As Integer, _
     ByVal wParam As Integer, _
     ByVal lParam As IntPtr) As Integer
+        Return Coredll.SendMessage(hWnd, Msg, wParam, lParam)
+    End Function
 
     ''' <summary>
     ''' Loads the record by passing myPosition to FillByViewID, which the rest of this form calls

@@ -9,13 +9,15 @@ Public Class DataFile
 
     Public ReadOnly Folder As String
     Public ReadOnly Path As String
+    Public ReadOnly ConStr As String
 
     Public Sub New()
         Folder = IO.Path.Combine(IO.Path.GetTempPath(), "myPNDBtest" & Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(Folder)
         Path = IO.Path.Combine(Folder, "data.sdf")
         IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "myPNDB.sdf"), Path)
-        myConStr = "Data Source ='" & Path & "';"
+        ConStr = "Data Source ='" & Path & "';"
+        myConStr = ConStr
         myPubFilterHistory = ""
         myPubFilterHistoryEx = ""
         myPubSipAuto = False
@@ -38,33 +40,41 @@ Public Class DataFile
 
     Public Sub AddTag(ByVal id As String, ByVal sortKey As Integer, ByVal name As String)
         Dim adapter As New tblTagTableAdapter()
-        adapter.Connection.ConnectionString = myConStr
+        adapter.Connection.ConnectionString = ConStr
         adapter.Insert(id, sortKey, name)
     End Sub
 
     Public Sub Save(ByVal ds As myPNDBDataSet)
         Dim adapter As New tblPNDBTableAdapter()
-        adapter.Connection.ConnectionString = myConStr
+        adapter.Connection.ConnectionString = ConStr
         adapter.Update(ds.tblPNDB)
     End Sub
 
     Public Function Records() As myPNDBDataSet.tblPNDBDataTable
         Dim adapter As New tblPNDBTableAdapter()
-        adapter.Connection.ConnectionString = myConStr
+        adapter.Connection.ConnectionString = ConStr
         Return adapter.GetData()
     End Function
 
     Public Function Tags() As myPNDBDataSet.tblTagDataTable
         Dim adapter As New tblTagTableAdapter()
-        adapter.Connection.ConnectionString = myConStr
+        adapter.Connection.ConnectionString = ConStr
         Return adapter.GetDataBySort()
     End Function
 
     Public Function Options() As myPNDBDataSet.tblOptionRow
         Dim adapter As New tblOptionTableAdapter()
-        adapter.Connection.ConnectionString = myConStr
+        adapter.Connection.ConnectionString = ConStr
         Return adapter.GetData().FindByOptionID(1)
     End Function
+
+    Public Sub SetOptions(ByVal change As Action(Of myPNDBDataSet.tblOptionRow))
+        Dim adapter As New tblOptionTableAdapter()
+        adapter.Connection.ConnectionString = ConStr
+        Dim table As myPNDBDataSet.tblOptionDataTable = adapter.GetData()
+        change(table.FindByOptionID(1))
+        adapter.Update(table)
+    End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Try

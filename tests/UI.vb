@@ -33,7 +33,7 @@ Public Module UI
                     Next
                 End If
                 For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                    If f.Visible AndAlso Not seen.Contains(f) Then
+                    If f.Visible AndAlso f.Modal AndAlso Not seen.Contains(f) Then
                         seen.Add(f)
                         opened.Add(f)
                         Dim dialog As Form = f
@@ -103,6 +103,11 @@ Public Module UI
                    AllControls(f).OfType(Of Button)().First(Function(b) b Is f.AcceptButton).PerformClick()
                End Sub
     End Function
+
+    ''' <summary>Clicks a control that has no PerformClick, such as a label.</summary>
+    Public Sub ClickOn(ByVal c As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
 
     Public Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
         Dim list As New List(Of Control)
