@@ -26,6 +26,7 @@ Partial Class frmCal
         '
         'MonthCalendar1
         '
+        Me.MonthCalendar1.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular)
         Me.MonthCalendar1.Location = New System.Drawing.Point(25, 15)
         Me.MonthCalendar1.MaxSelectionCount = 1
         Me.MonthCalendar1.Name = "MonthCalendar1"

@@ -22,6 +22,26 @@ Public Class RecordTests
     End Sub
 
     <Fact>
+    Public Sub ViewPutsTheDatesWhereTheOptionsSay()
+        Using w As New MainWindow()
+            w.Db.SetOptions(Sub(o)
+                                o.DateTimeViewPosition = "最後"
+                                o.Note1Name = "備考"
+                            End Sub)
+            w.Db.AddRecord(1, "一", "メモ", dateTime1:=#5/6/2024 7:08:09 AM#)
+            w.Start()
+            Dim labels As String = Nothing, values As String = Nothing
+            w.Click(w.Main.mnuView, [On](Of frmView)(Sub(d)
+                                                         labels = d.txbLbl1.Text
+                                                         values = d.txb1.Text
+                                                         d.mnuClose.PerformClick()
+                                                     End Sub))
+            Assert.Equal("文字1" & vbCrLf & vbCrLf & "備考" & vbCrLf & vbCrLf & "日時1", labels)
+            Assert.Equal("一" & vbCrLf & vbCrLf & "メモ" & vbCrLf & vbCrLf & "2024/5/6 7:08", values)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ViewerMovesThroughTheList()
         Using w As New MainWindow()
             For id As Integer = 1 To 3
