@@ -1,3 +1,5 @@
+Imports System.Data.SqlServerCe
+
 ''' <summary>
 ''' Adds one condition to the current filter. The result is only the two globals: each line of
 ''' myPubFilterHistoryEx is a condition that the callers join with " And " as the list's filter
@@ -211,8 +213,12 @@ Public Class frmSearch
                 myMsg("検索語を入力してください。")
                 Return
             End If
-            ' Single quotes are doubled so the word stays inside its quotes.
-            myFilterText = myKoumoku & " Like '%" & Replace(txbWord.Text, "'", "''") & "%'"
+            If myKoumoku = "Note1" Then
+                myFilterText = myMemoFilter(txbWord.Text)
+            Else
+                ' Single quotes are doubled so the word stays inside its quotes.
+                myFilterText = myKoumoku & " Like '%" & Replace(txbWord.Text, "'", "''") & "%'"
+            End If
             myHistoryText = "｢" & cmbKoumoku.Text & "｣に｢" & txbWord.Text & "｣が含まれる"
         End If
 
@@ -226,6 +232,32 @@ Public Class frmSearch
         End If
         Me.Close()
     End Sub
+    '************************************************************************
+    'myMemoFilter　メモに検索語があるデータのIDによる抽出式
+    '************************************************************************
+    Private Function myMemoFilter(ByVal myWord As String) As String
+        ' The list is filled without the memo (FillByGridAll), so the memo is searched in the data
+        ' file and the condition names the records found, e.g. "PNDBID In (3,7)". With none found,
+        ' "PNDBID Is Null" matches nothing.
+        Dim myIDs As New List(Of String)
+        Dim myCn As New SqlCeConnection(myConStr)
+        Dim myCd As SqlCeCommand = myCn.CreateCommand()
+        Dim myParam As New SqlCeParameter()
+        myCd.CommandText = "SELECT PNDBID FROM tblPNDB WHERE Note1 LIKE @myWord"
+        myParam.ParameterName = "@myWord"
+        myParam.Value = "%" & myWord & "%"
+        myCd.Parameters.Add(myParam)
+        myCn.Open()
+        Dim myDr As SqlCeDataReader = myCd.ExecuteReader()
+        While myDr.Read()
+            myIDs.Add(CStr(myDr(0)))
+        End While
+        myDr.Close()
+        myCn.Close()
+        myCn.Dispose()
+        If myIDs.Count = 0 Then Return "PNDBID Is Null"
+        Return "PNDBID In (" & String.Join(",", myIDs.ToArray()) & ")"
+    End Function
     '************************************************************************
     '条件の削除 (説明文と抽出式の同じ行を消す)
     '************************************************************************

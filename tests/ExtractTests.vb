@@ -40,6 +40,22 @@ Public Class ExtractTests
     End Sub
 
     <Fact>
+    Public Sub MemoWordNarrowsTheListAndTheTotals()
+        Using w As New MainWindow()
+            w.Db.AddRecord(1, "1", "赤い花")
+            w.Db.AddRecord(2, "2", "緑の葉")
+            w.Db.AddRecord(3, "4", "白い花" & vbCrLf & "二行目")
+            w.Start()
+            Extract(w, "メモ", Sub(d) d.txbWord.Text = "花")
+            Assert.Equal({1, 3}, w.Listed())
+            Assert.Equal("｢メモ｣に｢花｣が含まれる", myPubFilterHistory)
+            Assert.Equal({"5"}, TotalTests.Total(w, "文字1", {"合計"}).ToArray())
+            Extract(w, "メモ", Sub(d) d.txbWord.Text = "実")
+            Assert.Empty(w.Listed())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ConditionsAreReplacedOrDeleted()
         Using w As New MainWindow()
             w.Db.AddTag("10000003", 10, "趣味")

@@ -18,6 +18,8 @@ Public Class MainWindow
             "OpenOption|" & openOption & vbCrLf & "RegiKey|" & vbCrLf & "FontList|" & vbCrLf & "SipAuto|No" & vbCrLf, _
             Encoding.GetEncoding("Shift-JIS"))
         Environment.CurrentDirectory = Db.Folder
+        ' Mono's file dialogs start in the desktop folder, which a fresh machine may lack.
+        Environment.SetEnvironmentVariable("XDG_DESKTOP_DIR", IO.Directory.CreateDirectory(IO.Path.Combine(Db.Folder, "Desktop")).FullName)
         myConStr = Nothing
         myPubOpenOption = 0
         myPubRegiKey = Nothing
