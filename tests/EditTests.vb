@@ -25,7 +25,9 @@ Public Class EditTests
         Using w As New MainWindow()
             w.Db.AddRecord(5, "既存")
             w.Db.AddTag("10000000", 10, "仕事")
-            Dim png As String = IO.Path.Combine(w.Db.Folder, "pic.png")
+            ' Not named .png: Mono's file dialog would start drawing a thumbnail of it from a thread
+            ' that fails once the dialog has closed. The program reads the bytes as they are.
+            Dim png As String = IO.Path.Combine(w.Db.Folder, "pic.img")
             Using bmp As New Bitmap(30, 20)
                 bmp.Save(png, ImageFormat.Png)
             End Using
