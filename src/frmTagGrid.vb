@@ -10,6 +10,10 @@ Public Class frmTagGrid
 
         Me.TblOptionTableAdapter.Connection.ConnectionString = myConStr
 
+        ' The designer's style applies only under the list name the binding source exposes:
+        ' tblTag on the device, the row type name under Mono (as in frmGrid's myOptionSettei).
+        Me.TblTagTableStyleDataGridTableStyle.MappingName = CType(Me.TblTagBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
+
         If myPNDBDataSetUtil.DesignerUtil.IsRunTime Then
             Me.TblTagTableAdapter.FillBySort(Me.MyPNDBDataSet.tblTag)
         End If
