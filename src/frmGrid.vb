@@ -802,8 +802,9 @@ Public Class frmGrid
         'フルパスなファイルパスを取得する
         myFilePath = Assembly.GetExecutingAssembly().GetName().CodeBase
 
-        'ファイル名を除いた部分のパスを取得
-        myFilePath = myFilePath.Substring(0, myFilePath.LastIndexOf("\") + 1)
+        'ファイル名を除いた部分のパスを取得 (Mono gives a file: URI)
+        If myFilePath.StartsWith("file:") Then myFilePath = New Uri(myFilePath).LocalPath
+        myFilePath = myFilePath.Substring(0, myFilePath.LastIndexOf(Path.DirectorySeparatorChar) + 1)
 
         Return myFilePath
 

@@ -1,19 +1,20 @@
 Imports System.Text
 
 ''' <summary>
-''' The program as README starts it: the current folder holds the template myPNDB.sdf and a
-''' myPNDB.ini naming a copy of it (the data file, Db), and the main window is the default instance
-''' frmGrid, as My.Application makes it.
+''' The program as README starts it: its folder holds the template myPNDB.sdf and a myPNDB.ini
+''' naming a copy of it (the data file, Db), the current folder is another, and the main window is
+''' the default instance frmGrid, as My.Application makes it.
 ''' </summary>
 Public Class MainWindow
     Implements IDisposable
 
     Public ReadOnly Db As New DataFile()
     Public ReadOnly Main As frmGrid
+    ''' <summary>The settings file, beside the program.</summary>
+    Public Shared ReadOnly Ini As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "myPNDB.ini")
 
     Public Sub New(Optional ByVal openOption As Integer = 0, Optional ByVal dataFile As String = Nothing)
-        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "myPNDB.sdf"), IO.Path.Combine(Db.Folder, "myPNDB.sdf"))
-        IO.File.WriteAllText(IO.Path.Combine(Db.Folder, "myPNDB.ini"), _
+        IO.File.WriteAllText(Ini, _
             "ConnectionString|Data Source ='" & If(dataFile, Db.Path) & "';" & vbCrLf & "DataFileName|data" & vbCrLf & _
             "OpenOption|" & openOption & vbCrLf & "RegiKey|" & vbCrLf & "FontList|" & vbCrLf & "SipAuto|No" & vbCrLf, _
             Encoding.GetEncoding("Shift-JIS"))

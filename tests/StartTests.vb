@@ -49,7 +49,7 @@ Public Class StartTests
             w.Start()
             myPubFontList = "Tahoma" & vbTab
             w.Click(w.Main.mnuClose)
-            Dim ini As String() = IO.File.ReadAllLines(IO.Path.Combine(w.Db.Folder, "myPNDB.ini"), Encoding.GetEncoding("Shift-JIS"))
+            Dim ini As String() = IO.File.ReadAllLines(MainWindow.Ini, Encoding.GetEncoding("Shift-JIS"))
             Assert.Equal({"ConnectionString|Data Source ='" & w.Db.Path & "';", "DataFileName|data", "OpenOption|0", "RegiKey|", _
                           "FontList|Tahoma" & vbTab, "SipAuto|No", ""}, ini)
         End Using
@@ -85,6 +85,21 @@ Public Class StartTests
             w.Click(w.Main.mnuFileOpen, ChooseFile(text, 2), Answer())
             Assert.Equal({"このファイルは、myPNDBのデータファイルではありません。"}, Said.ToArray())
             Assert.Equal("未接続", w.Main.lblFileName.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheTemplateIsNeitherOverwrittenNorOpened()
+        Using w As New MainWindow()
+            w.Start()
+            Dim template As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "myPNDB.sdf")
+            Dim length As Long = New IO.FileInfo(template).Length
+            w.Click(w.Main.mnuFileNew, ChooseFile(template), Answer(DialogResult.Yes), Answer())
+            Assert.Equal("このファイルは上書きできません。", Said.Last())
+            w.Click(w.Main.mnuFileOpen, ChooseFile(template, 2), Answer())
+            Assert.Equal({"このファイルは開けません。"}, Said.ToArray())
+            Assert.Equal(length, New IO.FileInfo(template).Length)
+            Assert.Equal("data", w.Main.lblFileName.Text)
         End Using
     End Sub
 
