@@ -721,6 +721,9 @@ Public Class frmPermutation
         'ﾀｸ名選択ｺﾝﾎﾞﾎﾞｯｸｽの作成
         TblTagBeforBindingSource.Filter = "TagID <> '00000002'"
         TblTagAfterBindingSource.Filter = "TagID <> '00000001'"
+        ' Mono's combos do not follow their binding sources to the first row after the fill.
+        cmbBeforTag.SelectedIndex = TblTagBeforBindingSource.Position
+        cmbAfterTag.SelectedIndex = TblTagAfterBindingSource.Position
 
         '項目選択ｺﾝﾎﾞﾎﾞｯｸｽの作成
         Dim myOpt As myPNDBDataSet.tblOptionRow

@@ -22,6 +22,7 @@ Public Class frmSearch
         TblOptionTableAdapter.Fill(MyPNDBDataSet.tblOption)
         'タグ選択コンボに「すべて」は出さない
         TblTagBindingSource.Filter = "TagID <> '00000001'"
+        cmbTag.SelectedIndex = TblTagBindingSource.Position
         '****************************************************
         '画面に設定
         '****************************************************

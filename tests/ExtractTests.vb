@@ -85,6 +85,19 @@ Public Class ExtractTests
     End Sub
 
     <Fact>
+    Public Sub TagListLeftAsShownFiltersByTheTagItShows()
+        Using w As New MainWindow()
+            w.Db.AddTag("10000003", 10, "趣味")
+            w.Db.AddRecord(1, "a", tag1:="10000003/")
+            w.Db.AddRecord(2, "b")
+            w.Start()
+            Extract(w, "タグ", Sub(d) Exit Sub)
+            Assert.Equal({2}, w.Listed())
+            Assert.Equal({"｢タグ｣が未入力である"}, Conditions(w))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub DateRangeTakesTheWholeLastDayInTheListAndInTotals()
         Using w As New MainWindow()
             w.Db.AddRecord(1, "1", dateTime1:=#1/31/2024 11:00:00 PM#)

@@ -86,6 +86,25 @@ Public Class ReplaceTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub TagListsLeftAsShownAddToAndRemoveFromTheListedRecords()
+        Using w As New MainWindow()
+            w.Db.AddTag("10000000", 10, "仕事")
+            w.Db.AddTag("10000001", 20, "趣味")
+            w.Db.AddRecord(1, "a", tag1:="10000000/")
+            w.Db.AddRecord(2, "b", tag1:="10000000/10000001/")
+            w.Db.AddRecord(3, "c")
+            w.Start()
+            w.Main.cbxTagSelect.SelectedValue = "10000000"
+            Replace(w, "タグ", Sub(d) d.cmbAfterTag.SelectedValue = "10000001")
+            Assert.StartsWith("タグに「趣味」を登録しますか？", Said(1))
+            Assert.Equal({"10000000/10000001/", "10000000/10000001/", ""}, Texts(w, "Tag1"))
+            Replace(w, "タグ", Sub(d) d.cmbBeforTag.SelectedValue = "10000000")
+            Assert.StartsWith("登録されているタグから「仕事」を削除しますか？", Said(1))
+            Assert.Equal({"10000001/", "10000001/", ""}, Texts(w, "Tag1"))
+        End Using
+    End Sub
+
     ''' <summary>Runs one rearrangement on tab 1; after the count, 入替 asks whether to swap the names.</summary>
     Private Shared Sub Rearrange(ByVal w As MainWindow, ByVal kind As String, ByVal field1 As String, ByVal field2 As String, _
                                  ByVal fill As Action(Of frmPermutation), ByVal ParamArray after() As Action(Of Form))
