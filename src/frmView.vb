@@ -71,7 +71,7 @@ Public Class frmView
         ' at the end, in both branches.
         Panel1.Visible = False
         ' With no rows the boxes are cleared and the counter shows "(None)". Edit and image view
-        ' refuse to act when tbxPNDBID.Text is empty.
+        ' refuse to act when the binding source is empty.
         If MyPNDBDataSet.tblPNDB.Rows.Count = 0 Then
             txbLbl1.Text = ""
             txb1.Text = ""
@@ -590,7 +590,8 @@ Public Class frmView
     '(メニュー)編集
 
     Private Sub mnuEdit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuEdit.Click
-        If Me.tbxPNDBID.Text = "" Then
+        ' Mono's bound box keeps its last text when the list empties.
+        If Me.TblPNDBBindingSource.Count = 0 Then
             MessageBox.Show("データがありません")
             Exit Sub
         End If
@@ -649,7 +650,7 @@ Public Class frmView
 
     '(メニュー)画像表示
     Private Sub mnuImageView_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuImageView.Click
-        If Me.tbxPNDBID.Text <> "" Then
+        If Me.TblPNDBBindingSource.Count <> 0 Then
             Dim myPosition As Integer
             myPosition = CInt(Me.tbxPNDBID.Text)
             Dim frmView As New frmViewImage
