@@ -206,7 +206,8 @@ Public Class frmEdit
         For i = 0 To 7
             myRow("Title" & (i + 1)) = myTitles(i).Text
         Next
-        myRow.Note1 = tbxNote1.Text
+        ' Mono's box gives LF alone for Enter; the program's data use CR+LF.
+        myRow.Note1 = Replace(Replace(tbxNote1.Text, vbCrLf, vbLf), vbLf, vbCrLf)
         myRow.Tag1 = myTag1
         If myPicture Is Nothing Then
             myRow.SetPicture1Null()

@@ -110,8 +110,9 @@ Public Class frmPermutation
                     myFlg = 5
                 End If
             Else
-                myBefor = txbBefor.Text
-                myAfter = txbAfter.Text
+                ' Mono's boxes give LF alone for Enter; the code and the data use CR+LF.
+                myBefor = Replace(Replace(txbBefor.Text, vbCrLf, vbLf), vbLf, vbCrLf)
+                myAfter = Replace(Replace(txbAfter.Text, vbCrLf, vbLf), vbLf, vbCrLf)
                 If myBefor = "" Then
                     If myAfter = "" Then
                         myMsgText = "選択した項目の文字を全て削除しますか？"
@@ -288,6 +289,7 @@ Public Class frmPermutation
 
             myDate1 = False
             myDate2 = False
+            txbKugiriText.Text = Replace(Replace(txbKugiriText.Text, vbCrLf, vbLf), vbLf, vbCrLf)
 
             If cmbKoumoku1.Text = "" Or cmbKoumoku2.Text = "" Then
                 MessageBox.Show("項目を選択してください。")

@@ -39,7 +39,7 @@ Public Class EditTests
                                d.btnCal2.PerformClick()
                                d.tbxTitle1.Text = "題"
                                d.tbxTitle8.Text = "八"
-                               d.tbxNote1.Text = "メモ" & vbCrLf & "二行"
+                               d.tbxNote1.Text = "メモ" & vbLf & "12"
                                d.btnTag.PerformClick()
                                d.btnPicture.PerformClick()
                            End Sub),
@@ -61,10 +61,11 @@ Public Class EditTests
             Assert.Equal(#1/2/2024 3:04:05 AM#, row.DateTime1)
             Assert.Equal(#3/4/2024#, row.DateTime2)
             Assert.True(row.IsDateTime3Null)
-            Assert.Equal({"題", "八", "メモ" & vbCrLf & "二行", "10000000/"}, {row.Title1, row.Title8, row.Note1, row.Tag1})
+            Assert.Equal({"題", "八", "メモ" & vbCrLf & "12", "10000000/"}, {row.Title1, row.Title8, row.Note1, row.Tag1})
             Using m As New IO.MemoryStream(row.Picture1), img As New Bitmap(m)
                 Assert.Equal(New Size(30, 20), img.Size)
             End Using
+            Assert.Equal({"12"}, TotalTests.Total(w, "メモ", {"合計"}, 2).ToArray())
         End Using
     End Sub
 

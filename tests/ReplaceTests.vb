@@ -49,7 +49,7 @@ Public Class ReplaceTests
             w.Db.AddRecord(1, "", "abc")
             w.Db.AddRecord(2, "", "")
             w.Start()
-            Replace(w, "メモ", Sub(d) d.txbAfter.Text = vbCrLf & "end")
+            Replace(w, "メモ", Sub(d) d.txbAfter.Text = vbLf & "end")
             Assert.Equal({"abcend", "end"}, Texts(w, "Note1"))
             Replace(w, "メモ", Sub(d) d.txbAfter.Text = "top")
             Assert.Equal({"topabcend", "topend"}, Texts(w, "Note1"))
