@@ -143,7 +143,7 @@ Partial Class frmOption
         Me.Title7NameLabel.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold)
         Me.Title7NameLabel.Location = New System.Drawing.Point(3, 161)
         Me.Title7NameLabel.Name = "Title7NameLabel"
-        Me.Title7NameLabel.Size = New System.Drawing.Size(43, 14)
+        Me.Title7NameLabel.Size = New System.Drawing.Size(43, 15)
         Me.Title7NameLabel.Text = "文字7"
         '
         'Title8NameLabel
@@ -151,7 +151,7 @@ Partial Class frmOption
         Me.Title8NameLabel.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold)
         Me.Title8NameLabel.Location = New System.Drawing.Point(3, 184)
         Me.Title8NameLabel.Name = "Title8NameLabel"
-        Me.Title8NameLabel.Size = New System.Drawing.Size(43, 14)
+        Me.Title8NameLabel.Size = New System.Drawing.Size(43, 15)
         Me.Title8NameLabel.Text = "文字8"
         '
         'DateTime1AutoLabel
@@ -251,7 +251,7 @@ Partial Class frmOption
         Me.DateTime2NameLabel.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold)
         Me.DateTime2NameLabel.Location = New System.Drawing.Point(6, 71)
         Me.DateTime2NameLabel.Name = "DateTime2NameLabel"
-        Me.DateTime2NameLabel.Size = New System.Drawing.Size(47, 14)
+        Me.DateTime2NameLabel.Size = New System.Drawing.Size(47, 15)
         Me.DateTime2NameLabel.Text = "日時2"
         '
         'DateTime3NameLabel
@@ -293,7 +293,7 @@ Partial Class frmOption
         Me.Title2NameLabel.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold)
         Me.Title2NameLabel.Location = New System.Drawing.Point(3, 46)
         Me.Title2NameLabel.Name = "Title2NameLabel"
-        Me.Title2NameLabel.Size = New System.Drawing.Size(43, 14)
+        Me.Title2NameLabel.Size = New System.Drawing.Size(43, 15)
         Me.Title2NameLabel.Text = "文字2"
         '
         'Title3NameLabel
@@ -301,7 +301,7 @@ Partial Class frmOption
         Me.Title3NameLabel.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold)
         Me.Title3NameLabel.Location = New System.Drawing.Point(3, 69)
         Me.Title3NameLabel.Name = "Title3NameLabel"
-        Me.Title3NameLabel.Size = New System.Drawing.Size(43, 14)
+        Me.Title3NameLabel.Size = New System.Drawing.Size(43, 15)
         Me.Title3NameLabel.Text = "文字3"
         '
         'Title4NameLabel
@@ -309,7 +309,7 @@ Partial Class frmOption
         Me.Title4NameLabel.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold)
         Me.Title4NameLabel.Location = New System.Drawing.Point(3, 92)
         Me.Title4NameLabel.Name = "Title4NameLabel"
-        Me.Title4NameLabel.Size = New System.Drawing.Size(43, 14)
+        Me.Title4NameLabel.Size = New System.Drawing.Size(43, 15)
         Me.Title4NameLabel.Text = "文字4"
         '
         'Title5NameLabel
@@ -317,7 +317,7 @@ Partial Class frmOption
         Me.Title5NameLabel.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold)
         Me.Title5NameLabel.Location = New System.Drawing.Point(3, 115)
         Me.Title5NameLabel.Name = "Title5NameLabel"
-        Me.Title5NameLabel.Size = New System.Drawing.Size(43, 14)
+        Me.Title5NameLabel.Size = New System.Drawing.Size(43, 15)
         Me.Title5NameLabel.Text = "文字5"
         '
         'Title6NameLabel
@@ -325,7 +325,7 @@ Partial Class frmOption
         Me.Title6NameLabel.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold)
         Me.Title6NameLabel.Location = New System.Drawing.Point(3, 138)
         Me.Title6NameLabel.Name = "Title6NameLabel"
-        Me.Title6NameLabel.Size = New System.Drawing.Size(43, 14)
+        Me.Title6NameLabel.Size = New System.Drawing.Size(43, 15)
         Me.Title6NameLabel.Text = "文字6"
         '
         'mainMenu1
