@@ -357,7 +357,7 @@ Public Class frmEdit
 
     Private Sub mnuPaste_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPaste.Click
         ' Pasting does nothing when the clipboard holds no text, and no message is shown.
-        If Clipboard.GetDataObject().GetDataPresent(DataFormats.Text) Then
+        If Not Clipboard.GetDataObject() Is Nothing AndAlso Clipboard.GetDataObject().GetDataPresent(DataFormats.Text) Then
             Dim myCtlMain As TextBox = myFocusedTxb("この項目には貼付できません。")
             If Not myCtlMain Is Nothing Then
                 myCtlMain.SelectedText = Clipboard.GetDataObject().GetData("System.String", True)

@@ -902,6 +902,9 @@ Public Class frmGrid
     Private Sub myFileOpen()
 
         Dim myOpenFileDialog As OpenFileDialog
+        ' The file named before, put back by the Catch below.
+        Dim myOldConStr As String = myConStr
+        Dim myOldDataFileName As String = myDataFileName
 
         'ファイル選択ダイアログを作成
         myOpenFileDialog = New OpenFileDialog()
@@ -968,10 +971,22 @@ Public Class frmGrid
             End If
         Catch myEx As Exception
             Cursor.Current = Cursors.Default
-            ' Any exception during loading is reported as not being a myPNDB data file. By then
-            ' myConStr and myDataFileName already name the chosen file, and the menus keep
-            ' whatever state they had.
+            ' Any exception during loading is reported as not being a myPNDB data file. The file
+            ' named before is named again, so close saves it, and the menus are disabled as when
+            ' no file is open.
             MessageBox.Show("このファイルは、myPNDBのデータファイルではありません。")
+            myConStr = myOldConStr
+            myDataFileName = myOldDataFileName
+            cbxTagSelect.Enabled = False
+            mnuTagMaster.Enabled = False
+            mnuOption.Enabled = False
+            mnuAddNew.Enabled = False
+            mnuView.Enabled = False
+            mnuEdit.Enabled = False
+            mnuDel.Enabled = False
+            mnuDelAll.Enabled = False
+            mnuFunction.Enabled = False
+            mnuCompact.Enabled = False
             lblFileName.Text = "未接続"
             lblBunrui.Text = "タグ"
             TblPNDBDataGrid.Visible = True

@@ -460,7 +460,7 @@ Public Class frmOption
 
         'フォーカス 通常クリップボードにテキストがある
 
-        If Clipboard.GetDataObject().GetDataPresent(DataFormats.Text) Then
+        If Not Clipboard.GetDataObject() Is Nothing AndAlso Clipboard.GetDataObject().GetDataPresent(DataFormats.Text) Then
 
             'フォーカスのないときはコントロールを取り込む
 
@@ -513,8 +513,8 @@ Public Class frmOption
             MsgBox("追加するフォント名を入力して下さい。", vbExclamation)
             Exit Sub
         End If
-        ' Entries are tab-terminated, so the name is matched together with its trailing tab.
-        If myPubFontList Like "*" & cmbFontName1.Text & vbTab & "*" Then
+        ' Entries are tab-terminated, so the name is matched between tabs.
+        If InStr(vbTab & myPubFontList, vbTab & cmbFontName1.Text & vbTab) > 0 Then
             MsgBox("選択したフォント名は、すでに登録されています。", vbExclamation)
             Exit Sub
         Else
@@ -531,10 +531,10 @@ Public Class frmOption
             MsgBox("削除するフォント名を選択して下さい。", vbExclamation)
             Exit Sub
         End If
-        If myPubFontList Like "*" & cmbFontName1.Text & vbTab & "*" Then
-            ' Replace removes every occurrence of the name plus its tab.
-            myPubFontList = Replace(myPubFontList, cmbFontName1.Text & vbTab, "")
-            cmbFontName1.Items.RemoveAt(cmbFontName1.SelectedIndex)
+        If InStr(vbTab & myPubFontList, vbTab & cmbFontName1.Text & vbTab) > 0 Then
+            ' The entry is matched between tabs, so a name that ends another entry leaves it whole.
+            myPubFontList = Mid(Replace(vbTab & myPubFontList, vbTab & cmbFontName1.Text & vbTab, vbTab), 2)
+            cmbFontName1.Items.Remove(cmbFontName1.Text)
             cmbFontName1.Text = ""
         Else
             MsgBox("選択したフォント名が登録されていません。", vbExclamation)

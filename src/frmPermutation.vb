@@ -238,7 +238,7 @@ Public Class frmPermutation
                             Case 4, 5   '削除、全置換
                                 ' Only rows containing myBefor are written. Replace changes every
                                 ' occurrence in the field, not just the first.
-                                If myText Like "*" & myBefor & "*" Then
+                                If InStr(myText, myBefor) > 0 Then
                                     myText = Replace(myText, myBefor, myAfter)
                                     cm.CommandText = "UPDATE tblPNDB SET " & myColumnName & " = '" & mySqlText(myText) & "' WHERE PNDBID = " & PNDBID
                                     cm.ExecuteNonQuery()
@@ -943,7 +943,7 @@ Public Class frmPermutation
         Dim myTxb As TextBox
         ' The clipboard is checked before focus, so with no text on the clipboard nothing happens
         ' and no message appears.
-        If Not Clipboard.GetDataObject.GetDataPresent(DataFormats.Text) Then
+        If Clipboard.GetDataObject Is Nothing OrElse Not Clipboard.GetDataObject.GetDataPresent(DataFormats.Text) Then
             Exit Sub
         End If
         myTxb = myFocusedTxb()

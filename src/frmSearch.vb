@@ -321,7 +321,7 @@ Public Class frmSearch
     End Sub
     Private Sub mnuPaste_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPaste.Click
         Dim myTxb As TextBox
-        If Clipboard.GetDataObject().GetDataPresent(DataFormats.Text) Then
+        If Not Clipboard.GetDataObject() Is Nothing AndAlso Clipboard.GetDataObject().GetDataPresent(DataFormats.Text) Then
             myTxb = myFocusedTxb()
             If myTxb Is Nothing Then
                 myMsg("この項目には貼付できません。")

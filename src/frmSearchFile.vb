@@ -70,9 +70,9 @@ Public Class frmSearchFile
                 Dim myData As New StreamReader(myDataPath, Encoding.GetEncoding("Shift-JIS"))
                 Dim str As String = myData.ReadLine
                 Do Until IsNothing(str)
-                    ' Only the text between the first and second "|" is kept. A key line with no
-                    ' "|" raises an exception that ends loading.
-                    Dim myStr() As String = str.Split("|")
+                    ' The text after the first "|" is kept whole. A key line with no "|" raises an
+                    ' exception that ends loading.
+                    Dim myStr() As String = Split(str, "|", 2)
                     Select Case myStr(0)
                         Case "FilterFileName"
                             If myFilterFileName <> "" Then
@@ -95,8 +95,7 @@ Public Class frmSearchFile
                 myData.Close()
             End If
 
-            ' With no presets, apply and delete stay disabled, because the arrays below are never
-            ' filled.
+            ' With no presets, apply and delete stay disabled until 登録 fills the arrays below.
             If myFilterFileName = "" Then
                 lsbFilterFileName.Enabled = False
                 mnuFilter.Enabled = False
@@ -327,6 +326,9 @@ Public Class frmSearchFile
         For i = 0 To UBound(mySptName)
             lsbFilterFileName.Items.Add(mySptName(i))
         Next
+        lsbFilterFileName.Enabled = True
+        mnuFilter.Enabled = True
+        mnuDel.Enabled = True
     End Sub
 
     '戻る

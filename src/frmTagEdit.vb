@@ -365,7 +365,7 @@ Public Class frmTagEdit
     Private Sub mnuPaste_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPaste.Click
 
         ' Pasting does nothing when the clipboard holds no text, and no message is shown.
-        If Clipboard.GetDataObject().GetDataPresent(DataFormats.Text) Then
+        If Not Clipboard.GetDataObject() Is Nothing AndAlso Clipboard.GetDataObject().GetDataPresent(DataFormats.Text) Then
             '選択された項目名取得
             Dim myCtlMain As TextBox = myFocusedTxb()
             '貼付不可時メッセージ

@@ -365,7 +365,7 @@ Public Class frmTotal
         Dim myTxb As TextBox
         Dim myInpuFlg As Boolean
         ' Without text on the clipboard, paste does nothing and shows no message.
-        If Clipboard.GetDataObject().GetDataPresent(DataFormats.Text) Then
+        If Not Clipboard.GetDataObject() Is Nothing AndAlso Clipboard.GetDataObject().GetDataPresent(DataFormats.Text) Then
             myTxb = myFocusedTxb()
             If myTxb Is Nothing OrElse myTxb.ReadOnly = True Then
                 myInpuFlg = (InputPanel1.Enabled)

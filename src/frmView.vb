@@ -404,13 +404,12 @@ Public Class frmView
             End Select
 
             ' Each entry ends with two CRLFs, so 4 characters are cut from the end of each
-            ' combined string. When a string is 4 characters or shorter, the box keeps whatever it
-            ' held last.
+            ' combined string. With no entry shown, the box is emptied.
             myLen = Len(vbCrLf) * 2
             myLength = Len(mySumLabel) - myLen
-            If myLength > 0 Then txbLbl1.Text = Microsoft.VisualBasic.Left(mySumLabel, myLength)
+            txbLbl1.Text = Microsoft.VisualBasic.Left(mySumLabel, Math.Max(myLength, 0))
             myLength = Len(mySumTextBox) - myLen
-            If myLength > 0 Then txb1.Text = Microsoft.VisualBasic.Left(mySumTextBox, myLength)
+            txb1.Text = Microsoft.VisualBasic.Left(mySumTextBox, Math.Max(myLength, 0))
 
             ' Heights must be recomputed after the final combined text is in the boxes.
             Me.myHeightChange()

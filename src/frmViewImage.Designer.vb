@@ -8,6 +8,8 @@ Partial Class frmViewImage
         If disposing AndAlso components IsNot Nothing Then
             components.Dispose()
         End If
+        ' The picture box does not free the bitmap copy that Load gave it.
+        If disposing AndAlso pcbImage.Image IsNot Nothing Then pcbImage.Image.Dispose()
         MyBase.Dispose(disposing)
     End Sub
 

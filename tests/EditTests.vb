@@ -185,6 +185,8 @@ Public Class EditTests
                 Sub(f, box, other, menus, peek)
                     f.Activate()
                     box.Focus()
+                    Clipboard.Clear()
+                    menus(3).PerformClick()
                     box.Text = "abc"
                     menus(0).PerformClick()
                     seen.Add(box.SelectedText)
@@ -208,6 +210,39 @@ Public Class EditTests
             Assert.Equal({"abc", "|abc", "abcabc", "abc", "|abc", "abcabc"}, seen.ToArray())
             Assert.Equal({"この項目では複写できません。"}, Said.ToArray())
             Assert.Equal("abcabc", Record(w, 1).Title2)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PasteWithNothingOnTheClipboardDoesNothing()
+        Using w As New MainWindow()
+            w.Db.AddRecord(1, "a")
+            w.Start()
+            Clipboard.Clear()
+            w.Click(w.Main.mnuTagMaster,
+                    [On](Of frmTagGrid)(Sub(d)
+                                           d.mnuAddNew.PerformClick()
+                                           d.mnuClose.PerformClick()
+                                       End Sub),
+                    [On](Of frmTagEdit)(Sub(d)
+                                           d.mnuPaste.PerformClick()
+                                           d.mnuClose.PerformClick()
+                                       End Sub),
+                    Answer(DialogResult.Yes))
+            w.Click(w.Main.mnuSearch, [On](Of frmSearch)(Sub(d)
+                                                             d.mnuPaste.PerformClick()
+                                                             d.mnuClose.PerformClick()
+                                                         End Sub))
+            w.Click(w.Main.mnuPermutation, [On](Of frmPermutation)(Sub(d)
+                                                                       d.mnuPaste.PerformClick()
+                                                                       d.mnuClose.PerformClick()
+                                                                   End Sub))
+            w.Click(w.Main.mnuOption, [On](Of frmOption)(Sub(d)
+                                                             d.mnuPast.PerformClick()
+                                                             d.MenuItem5.PerformClick()
+                                                         End Sub),
+                    Answer(DialogResult.Yes))
+            Assert.Equal({"変更した内容は保存されませんが、この画面を閉じてもよろしいですか？"}, Said.ToArray())
         End Using
     End Sub
 

@@ -88,13 +88,18 @@ Public Class OptionTests
                                            d.cmbFontName1.SelectedIndex = 0
                                            d.btnFontDel.PerformClick()
                                            fonts.Add(myPubFontList)
+                                           ' Typed into the combo's own text box, as a user types, so no item is selected.
+                                           CType(GetType(ComboBox).GetField("textbox_ctrl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(d.cmbFontName1), TextBox).Text = "IPAGothic"
+                                           d.btnFontDel.PerformClick()
+                                           fonts.Add(myPubFontList)
                                            d.MenuItem5.PerformClick()
                                        End Sub),
                     Answer(), Answer(DialogResult.Yes))
             Assert.Equal({70D, 0D, 123D}, widths.ToArray())
             Assert.Equal({"Tahoma", "ＭＳ Ｐゴシック", "ＭＳ ゴシック", "IPAGothic", _
                           "Tahoma" & vbTab & "ＭＳ Ｐゴシック" & vbTab & "ＭＳ ゴシック" & vbTab & "IPAGothic" & vbTab, _
-                          "ＭＳ Ｐゴシック" & vbTab & "ＭＳ ゴシック" & vbTab & "IPAGothic" & vbTab}, fonts.ToArray())
+                          "ＭＳ Ｐゴシック" & vbTab & "ＭＳ ゴシック" & vbTab & "IPAGothic" & vbTab, _
+                          "ＭＳ Ｐゴシック" & vbTab & "ＭＳ ゴシック" & vbTab}, fonts.ToArray())
             Assert.Equal("選択したフォント名は、すでに登録されています。", Said(0))
         End Using
     End Sub

@@ -40,6 +40,11 @@ Public Class ReplaceTests
             Assert.Equal({"赤い実と実", "青い実", "白い花"}, Texts(w, "Title1"))
             Assert.True(IO.File.Exists(IO.Path.Combine(w.Db.Folder, "data.bak")))
             Assert.Equal("青い実", w.Main.TblPNDBDataGrid(1, 2))
+            Replace(w, "文字1", Sub(d)
+                                  d.txbBefor.Text = "い?"
+                                  d.txbAfter.Text = "x"
+                              End Sub)
+            Assert.Equal("0件処理しました。", Said(2))
         End Using
     End Sub
 

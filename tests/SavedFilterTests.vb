@@ -20,11 +20,14 @@ Public Class SavedFilterTests
             w.Start()
             Dim file As String = IO.Path.Combine(w.Db.Folder, "data.txt")
             w.Main.cbxTagSelect.SelectedValue = "10000000"
+            Dim usable As Boolean() = Nothing
             History(w, Sub(d)
                            d.txbNewFilterFileName.Text = "仕事だけ"
                            d.mnuSave.PerformClick()
+                           usable = {d.lsbFilterFileName.Enabled, d.mnuFilter.Enabled, d.mnuDel.Enabled}
                        End Sub)
             Assert.True(IO.File.Exists(file))
+            Assert.Equal({True, True, True}, usable)
 
             w.Main.cbxTagSelect.SelectedValue = "00000001"
             Dim listed As String() = Nothing

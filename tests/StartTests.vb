@@ -85,6 +85,9 @@ Public Class StartTests
             w.Click(w.Main.mnuFileOpen, ChooseFile(text, 2), Answer())
             Assert.Equal({"このファイルは、myPNDBのデータファイルではありません。"}, Said.ToArray())
             Assert.Equal("未接続", w.Main.lblFileName.Text)
+            Assert.False(w.Main.mnuAddNew.Enabled)
+            w.Click(w.Main.mnuClose)
+            Assert.Contains("ConnectionString|Data Source ='" & other & "';", IO.File.ReadAllLines(MainWindow.Ini, Encoding.GetEncoding("Shift-JIS")))
         End Using
     End Sub
 
