@@ -50,9 +50,9 @@ Partial Class frmOption
         Me.mnuSelectAll = New System.Windows.Forms.MenuItem
         Me.mnuCopy = New System.Windows.Forms.MenuItem
         Me.mnuCut = New System.Windows.Forms.MenuItem
-        Me.mnuPast = New System.Windows.Forms.MenuItem
+        Me.mnuPaste = New System.Windows.Forms.MenuItem
         Me.MenuItem1 = New System.Windows.Forms.MenuItem
-        Me.MenuItem5 = New System.Windows.Forms.MenuItem
+        Me.mnuClose = New System.Windows.Forms.MenuItem
         Me.TabControl1 = New System.Windows.Forms.TabControl
         Me.TabPage1 = New System.Windows.Forms.TabPage
         Me.DateTimeViewPositionLabel = New System.Windows.Forms.Label
@@ -342,9 +342,9 @@ Partial Class frmOption
         Me.mnuItem1.MenuItems.Add(Me.mnuSelectAll)
         Me.mnuItem1.MenuItems.Add(Me.mnuCopy)
         Me.mnuItem1.MenuItems.Add(Me.mnuCut)
-        Me.mnuItem1.MenuItems.Add(Me.mnuPast)
+        Me.mnuItem1.MenuItems.Add(Me.mnuPaste)
         Me.mnuItem1.MenuItems.Add(Me.MenuItem1)
-        Me.mnuItem1.MenuItems.Add(Me.MenuItem5)
+        Me.mnuItem1.MenuItems.Add(Me.mnuClose)
         Me.mnuItem1.Text = "メニュー"
         '
         'mnuSelectAll
@@ -359,17 +359,17 @@ Partial Class frmOption
         '
         Me.mnuCut.Text = "切取"
         '
-        'mnuPast
+        'mnuPaste
         '
-        Me.mnuPast.Text = "貼付"
+        Me.mnuPaste.Text = "貼付"
         '
         'MenuItem1
         '
         Me.MenuItem1.Text = "-"
         '
-        'MenuItem5
+        'mnuClose
         '
-        Me.MenuItem5.Text = "戻る"
+        Me.mnuClose.Text = "戻る"
         '
         'TabControl1
         '
@@ -1284,8 +1284,8 @@ Partial Class frmOption
     Friend WithEvents mnuSelectAll As System.Windows.Forms.MenuItem
     Friend WithEvents mnuCopy As System.Windows.Forms.MenuItem
     Friend WithEvents mnuCut As System.Windows.Forms.MenuItem
-    Friend WithEvents mnuPast As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem5 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuPaste As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuClose As System.Windows.Forms.MenuItem
     Friend WithEvents Title8NameTextBox As System.Windows.Forms.TextBox
     Friend WithEvents Title7NameTextBox As System.Windows.Forms.TextBox
     Friend WithEvents Title8WitdhNumericUpDown As System.Windows.Forms.NumericUpDown

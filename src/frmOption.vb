@@ -429,7 +429,7 @@ Public Class frmOption
                 InputPanel1.Enabled = True
             End If
         Else
-            Clipboard.SetDataObject(CType(myTxb.SelectedText, System.String))
+            Clipboard.SetDataObject(myTxb.SelectedText)
         End If
 
     End Sub
@@ -449,14 +449,14 @@ Public Class frmOption
                 InputPanel1.Enabled = True
             End If
         ElseIf myTxb.SelectionLength > 0 Then
-            Clipboard.SetDataObject(CType(myTxb.SelectedText, System.String))
+            Clipboard.SetDataObject(myTxb.SelectedText)
             myTxb.SelectedText = ""
         End If
 
 
     End Sub
 
-    Private Sub mnuPast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPast.Click
+    Private Sub mnuPaste_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPaste.Click
 
         'フォーカス 通常クリップボードにテキストがある
 
@@ -479,7 +479,7 @@ Public Class frmOption
                 End If
             Else
                 ' Replaces the current selection with the clipboard text.
-                myTxb.SelectedText = CType(Clipboard.GetDataObject().GetData("System.String", True), System.String)
+                myTxb.SelectedText = Clipboard.GetDataObject().GetData("System.String", True)
             End If
 
 
@@ -487,7 +487,7 @@ Public Class frmOption
 
     End Sub
 
-    Private Sub MenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem5.Click
+    Private Sub mnuClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuClose.Click
         Me.Close()
     End Sub
 

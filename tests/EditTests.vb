@@ -238,8 +238,8 @@ Public Class EditTests
                                                                        d.mnuClose.PerformClick()
                                                                    End Sub))
             w.Click(w.Main.mnuOption, [On](Of frmOption)(Sub(d)
-                                                             d.mnuPast.PerformClick()
-                                                             d.MenuItem5.PerformClick()
+                                                             d.mnuPaste.PerformClick()
+                                                             d.mnuClose.PerformClick()
                                                          End Sub),
                     Answer(DialogResult.Yes))
             Assert.Equal({"変更した内容は保存されませんが、この画面を閉じてもよろしいですか？"}, Said.ToArray())

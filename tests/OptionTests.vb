@@ -55,7 +55,7 @@ Public Class OptionTests
                                            d.TabControl1.SelectedIndex = 1
                                            d.Title2NameTextBox.Text = "メモ"
                                            d.mnuSave.PerformClick()
-                                           d.MenuItem5.PerformClick()
+                                           d.mnuClose.PerformClick()
                                        End Sub),
                     Answer(), Answer(DialogResult.Yes))
             Assert.Equal({"項目名に｢タグ｣｢メモ｣は使用できません。", "変更した内容は保存されませんが、この画面を閉じてもよろしいですか？"}, Said.ToArray())
@@ -92,7 +92,7 @@ Public Class OptionTests
                                            CType(GetType(ComboBox).GetField("textbox_ctrl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(d.cmbFontName1), TextBox).Text = "IPAGothic"
                                            d.btnFontDel.PerformClick()
                                            fonts.Add(myPubFontList)
-                                           d.MenuItem5.PerformClick()
+                                           d.mnuClose.PerformClick()
                                        End Sub),
                     Answer(), Answer(DialogResult.Yes))
             Assert.Equal({70D, 0D, 123D}, widths.ToArray())
