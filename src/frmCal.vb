@@ -7,8 +7,8 @@ Public Class frmCal
     ' フォーム設定処理
     Private Sub frmCal_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim pos As Point
-        Dim sw As Integer
         Dim sh As Integer
+        Dim sw As Integer
 
         'コントロールの配置
         Me.Width = Me.MonthCalendar1.Width + 6
@@ -27,12 +27,11 @@ Public Class frmCal
         Me.btnCancel.Location = pos
 
         ' スクリーンの幅と高さ取得
-        sw = System.Windows.Forms.Screen.PrimaryScreen.Bounds.Height
-        ' sw holds the screen height and sh the width, so X centres with sh and Y with sw.
-        sh = System.Windows.Forms.Screen.PrimaryScreen.Bounds.Width
+        sh = System.Windows.Forms.Screen.PrimaryScreen.Bounds.Height
+        sw = System.Windows.Forms.Screen.PrimaryScreen.Bounds.Width
         ' フォームの位置を中央に設定
-        pos.X = CInt((sh - Me.Width) / 2)
-        pos.Y = CInt((sw - Me.Height) / 2)
+        pos.X = CInt((sw - Me.Width) / 2)
+        pos.Y = CInt((sh - Me.Height) / 2)
         Me.Location = pos
     End Sub
 

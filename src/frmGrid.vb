@@ -195,7 +195,7 @@ Public Class frmGrid
 
         Dim myDataStyle As DataGridTableStyle
         Dim myTextColumnStyle As DataGridTextBoxColumn
-        Dim myWitdh As Integer
+        Dim myFontSize As Integer
         Dim myFontName As String
         Dim myRow As myPNDBDataSet.tblOptionRow
 
@@ -368,10 +368,10 @@ Public Class frmGrid
 
             '保存されているフォントサイズが未設定あればデフォルトのフォントサイズを設定
             If myRow.FontSize1 = 0 Then
-                ' Here the value is a font size in points; 0 falls back to 9, the designer size.
-                myWitdh = 9
+                ' 0 falls back to 9, the designer size.
+                myFontSize = 9
             Else
-                myWitdh = myRow.FontSize1
+                myFontSize = myRow.FontSize1
             End If
 
             'フォントの太さ・斜体などを設定し各コントロールにフォントを設定
@@ -379,17 +379,17 @@ Public Class frmGrid
                 ' Only these two stored style strings are recognised; anything else, including
                 ' empty, gives regular.
                 Case "太字"
-                    lblBunrui.Font = New Font(myFontName, myWitdh, FontStyle.Bold)
-                    cbxTagSelect.Font = New Font(myFontName, myWitdh, FontStyle.Bold)
-                    TblPNDBDataGrid.Font = New Font(myFontName, myWitdh, FontStyle.Bold)
+                    lblBunrui.Font = New Font(myFontName, myFontSize, FontStyle.Bold)
+                    cbxTagSelect.Font = New Font(myFontName, myFontSize, FontStyle.Bold)
+                    TblPNDBDataGrid.Font = New Font(myFontName, myFontSize, FontStyle.Bold)
                 Case "斜体"
-                    lblBunrui.Font = New Font(myFontName, myWitdh, FontStyle.Italic)
-                    cbxTagSelect.Font = New Font(myFontName, myWitdh, FontStyle.Italic)
-                    TblPNDBDataGrid.Font = New Font(myFontName, myWitdh, FontStyle.Italic)
+                    lblBunrui.Font = New Font(myFontName, myFontSize, FontStyle.Italic)
+                    cbxTagSelect.Font = New Font(myFontName, myFontSize, FontStyle.Italic)
+                    TblPNDBDataGrid.Font = New Font(myFontName, myFontSize, FontStyle.Italic)
                 Case Else
-                    lblBunrui.Font = New Font(myFontName, myWitdh, FontStyle.Regular)
-                    cbxTagSelect.Font = New Font(myFontName, myWitdh, FontStyle.Regular)
-                    TblPNDBDataGrid.Font = New Font(myFontName, myWitdh, FontStyle.Regular)
+                    lblBunrui.Font = New Font(myFontName, myFontSize, FontStyle.Regular)
+                    cbxTagSelect.Font = New Font(myFontName, myFontSize, FontStyle.Regular)
+                    TblPNDBDataGrid.Font = New Font(myFontName, myFontSize, FontStyle.Regular)
             End Select
 
             'ラベルの大きさをコンボバックスの大きさに合わせる
@@ -704,7 +704,7 @@ Public Class frmGrid
 
             'ファイルに保存されていた「閲覧」「修正」での表示位置「記事内容」の表示行数を設定
             If Not IsNumeric(myRow.NoteNameViewText1) Then
-                ' This is the only write in this method. A non-numeric note line count is replaced
+                ' This is the only write in this method. A non-numeric memo tab width is replaced
                 ' with "8" and saved to the database at once.
                 myRow.BeginEdit()
                 myRow.NoteNameViewText1 = "8"
@@ -1120,7 +1120,7 @@ Public Class frmGrid
         Dim searchFilter As String
         Dim searchTagID As String
         Dim searchPosition As Integer
-        Dim myPosiStr As String
+        Dim myLblBunruiText As String
 
         If TblPNDBBindingSource.Count = 0 Then
             '表示可能な行が存在しない場合
@@ -1148,7 +1148,7 @@ Public Class frmGrid
                 searchFilter = TblPNDBBindingSource.Filter
                 searchTagID = cbxTagSelect.SelectedValue
 
-                myPosiStr = lblBunrui.Text
+                myLblBunruiText = lblBunrui.Text
 
                 'データバインディングソースのデータセットを一旦クリア
                 mycmbTagChangeSkip = True
@@ -1183,7 +1183,7 @@ Public Class frmGrid
                 '存在しない場合はフィルタ前と同じ行
                 TblPNDBBindingSource.Position = myPosition
 
-                lblBunrui.Text = myPosiStr
+                lblBunrui.Text = myLblBunruiText
             End If
             'データセットをクリア
             frmViewX.MyPNDBDataSet.tblPNDB.Clear()
@@ -1207,7 +1207,7 @@ Public Class frmGrid
         Dim searchFilter As String
         Dim searchTagID As String
         Dim searchPosition As Integer
-        Dim myPosiStr As String
+        Dim myLblBunruiText As String
 
         If TblPNDBBindingSource.Count = 0 Then
             '表示可能な行が存在しない場合
@@ -1233,7 +1233,7 @@ Public Class frmGrid
                 searchFilter = TblPNDBBindingSource.Filter
                 searchTagID = cbxTagSelect.SelectedValue
 
-                myPosiStr = lblBunrui.Text
+                myLblBunruiText = lblBunrui.Text
 
                 'データバインディングソースのデータセットを一旦クリア
                 mycmbTagChangeSkip = True
@@ -1264,7 +1264,7 @@ Public Class frmGrid
                 '存在しない場合はフィルタ前と同じ行
                 TblPNDBBindingSource.Position = myPosition
 
-                lblBunrui.Text = myPosiStr
+                lblBunrui.Text = myLblBunruiText
             End If
 
             'データセットクリア
@@ -1288,7 +1288,7 @@ Public Class frmGrid
         Dim searchFilter As String
         Dim searchTagID As String
         Dim searchPosition As Integer
-        Dim myPosiStr As String
+        Dim myLblBunruiText As String
 
         '現在選択されている行番号を取得
         myPosition = TblPNDBBindingSource.Position
@@ -1310,7 +1310,7 @@ Public Class frmGrid
             searchFilter = TblPNDBBindingSource.Filter
             searchTagID = cbxTagSelect.SelectedValue
 
-            myPosiStr = lblBunrui.Text
+            myLblBunruiText = lblBunrui.Text
 
             'データバインディングソースのデータセットを一旦クリア
             mycmbTagChangeSkip = True
@@ -1341,7 +1341,7 @@ Public Class frmGrid
             '存在しない場合はフィルタ前と同じ行
             TblPNDBBindingSource.Position = myPosition
 
-            lblBunrui.Text = myPosiStr
+            lblBunrui.Text = myLblBunruiText
         End If
         '----------------------------------------------------
         '***************************************************
@@ -1573,7 +1573,7 @@ Public Class frmGrid
         Dim frmPermutationX As frmPermutation
         Dim searchFilter As String
         Dim searchTagID As String
-        Dim myPosiStr As String
+        Dim myLblBunruiText As String
         Dim myEngine As SqlServerCe.SqlCeEngine
         Dim myEx As Exception
 
@@ -1604,7 +1604,7 @@ Public Class frmGrid
                 searchFilter = TblPNDBBindingSource.Filter
                 searchTagID = cbxTagSelect.SelectedValue
 
-                myPosiStr = lblBunrui.Text
+                myLblBunruiText = lblBunrui.Text
 
                 'データバインディングソースのデータセットを一旦クリア
                 mycmbTagChangeSkip = True
@@ -1629,7 +1629,7 @@ Public Class frmGrid
                     TblPNDBBindingSource.Position = myPosition
                 End If
 
-                lblBunrui.Text = myPosiStr
+                lblBunrui.Text = myLblBunruiText
                 '置換は全件処理なため、データベースの圧縮を実知
                 myEngine = New SqlServerCe.SqlCeEngine(myConStr)
                 Try

@@ -8,7 +8,7 @@ Public Class frmList
         Dim ScreenMaxX As Integer
         Dim ScreenMaxY As Integer
         Dim FontSiz As Integer
-        Dim FontStyleName As String
+        Dim FontName As String
         Dim iPoint As Point
         Dim MyOptionRow As myPNDBDataSet.tblOptionRow
 
@@ -19,9 +19,9 @@ Public Class frmList
         MyOptionRow = MyPNDBDataSet.tblOption.FindByOptionID(1)
 
         If MyOptionRow.FontName1 = "" Then
-            FontStyleName = "ＭＳ　Ｐゴシック"
+            FontName = "ＭＳ　Ｐゴシック"
         Else
-            FontStyleName = MyOptionRow.FontName1
+            FontName = MyOptionRow.FontName1
         End If
         If MyOptionRow.FontSize1 = 0 Then
             FontSiz = 9
@@ -31,11 +31,11 @@ Public Class frmList
         ' Any other style text falls back to regular.
         Select Case MyOptionRow.FontStile1
         Case "太字"
-            ListBox1.Font = New Font(FontStyleName, FontSiz, FontStyle.Bold)
+            ListBox1.Font = New Font(FontName, FontSiz, FontStyle.Bold)
         Case "斜体"
-            ListBox1.Font = New Font(FontStyleName, FontSiz, FontStyle.Italic)
+            ListBox1.Font = New Font(FontName, FontSiz, FontStyle.Italic)
         Case Else
-            ListBox1.Font = New Font(FontStyleName, FontSiz, FontStyle.Regular)
+            ListBox1.Font = New Font(FontName, FontSiz, FontStyle.Regular)
         End Select
         '         フォームのサイズを調整する
         Me.Width = ListBox1.Width + _

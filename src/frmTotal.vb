@@ -180,8 +180,8 @@ Public Class frmTotal
     Private Sub frmTotal_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim myDr1 As myPNDBDataSet.tblOptionRow
         Dim myCtl As Control
-        Dim myStr As String
-        Dim myInt As Integer
+        Dim myFontName As String
+        Dim myFontSize As Integer
         '****************************************************
         'ファイル読込
         '****************************************************
@@ -206,14 +206,14 @@ Public Class frmTotal
                 cmbKoumoku.Items.Add("メモ")
                 '文字永井戸等の設定
                 If .FontName1 = "" Then
-                    myStr = "ＭＳ Ｐゴシック"
+                    myFontName = "ＭＳ Ｐゴシック"
                 Else
-                    myStr = .FontName1
+                    myFontName = .FontName1
                 End If
                 If .FontSize1 = 0 Then
-                    myInt = 9
+                    myFontSize = 9
                 Else
-                    myInt = .FontSize1
+                    myFontSize = .FontSize1
                 End If
 
                 For Each myCtl In Panel1.Controls
@@ -221,11 +221,11 @@ Public Class frmTotal
                         'myCtlを表示用Fontにする
                         Select Case .FontStile1
                             Case "太字"
-                                myCtl.Font = New Font(myStr, myInt, FontStyle.Bold)
+                                myCtl.Font = New Font(myFontName, myFontSize, FontStyle.Bold)
                             Case "斜体"
-                                myCtl.Font = New Font(myStr, myInt, FontStyle.Italic)
+                                myCtl.Font = New Font(myFontName, myFontSize, FontStyle.Italic)
                             Case Else
-                                myCtl.Font = New Font(myStr, myInt, FontStyle.Regular)
+                                myCtl.Font = New Font(myFontName, myFontSize, FontStyle.Regular)
                         End Select
                     End If
                 Next
