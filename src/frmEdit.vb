@@ -19,17 +19,17 @@ Public Class frmEdit
     Private myPicture As Byte()                 '画像データ
 
     ''' <summary>編集画面のフォームを表示する。</summary>
-    ''' <param name="myPosition">修正するPNDBID　-60001は追加</param>
-    Public Sub mySetPosition(ByVal myPosition As Integer)
+    ''' <param name="mySetPNDBID">修正するPNDBID　-60001は追加</param>
+    Public Sub mySetPosition(ByVal mySetPNDBID As Integer)
         'データベース接続文字列設定
         Me.TblPNDBTableAdapter.Connection.ConnectionString = myConStr
         Me.TblTagTableAdapter.Connection.ConnectionString = myConStr
         Me.TblOptionTableAdapter.Connection.ConnectionString = myConStr
 
         ' For a new record nothing is filled, so Load and save see an empty tblPNDB.
-        If myPosition <> -60001 Then
+        If mySetPNDBID <> -60001 Then
             '取得したIDのデータを取得
-            Me.TblPNDBTableAdapter.FillByID(Me.MyPNDBDataSet.tblPNDB, myPosition)
+            Me.TblPNDBTableAdapter.FillByID(Me.MyPNDBDataSet.tblPNDB, mySetPNDBID)
         End If
     End Sub
 

@@ -56,12 +56,12 @@ Public Class frmView
     End Function
 
     ''' <summary>
-    ''' Loads the record by passing myPosition to FillByViewID, which the rest of this form calls
-    ''' with a PNDBID. It keeps f because myAllView, navigation and undo all dereference myfrm_Grid.
+    ''' Loads the record with this PNDBID. It keeps f because myAllView, navigation and undo all
+    ''' dereference myfrm_Grid.
     ''' </summary>
-    Public Sub mySetPosition(ByVal myPosition As Integer, ByVal f As frmGrid)
+    Public Sub mySetPosition(ByVal mySetPNDBID As Integer, ByVal f As frmGrid)
         TblPNDBTableAdapter.Connection.ConnectionString = myConStr
-        TblPNDBTableAdapter.FillByViewID(Me.MyPNDBDataSet.tblPNDB, myPosition)
+        TblPNDBTableAdapter.FillByViewID(Me.MyPNDBDataSet.tblPNDB, mySetPNDBID)
         myfrm_Grid = f
     End Sub
 
@@ -566,12 +566,12 @@ Public Class frmView
             End If
             g.Dispose()
 
-            Dim myString As Integer
-            myString = 8
+            Dim myTabWidth As Integer
+            myTabWidth = 8
             ' The value stays 8 unless NoteNameViewText1 is numeric. It is multiplied by 4 before
             ' sending, so the default sends 32.
-            If IsNumeric(myOptionRow.NoteNameViewText1) Then myString = myOptionRow.NoteNameViewText1
-            SendMessage(txb1.Handle, 203, 1, New Integer() {myString * 4})
+            If IsNumeric(myOptionRow.NoteNameViewText1) Then myTabWidth = myOptionRow.NoteNameViewText1
+            SendMessage(txb1.Handle, 203, 1, New Integer() {myTabWidth * 4})
 
         End If
 
@@ -594,19 +594,19 @@ Public Class frmView
             MessageBox.Show("データがありません")
             Exit Sub
         End If
-        Dim myPosition As Integer
+        Dim myPNDBID As Integer
         ' The record ID is read from the hidden bound box, not from the grid.
-        myPosition = CInt(Me.tbxPNDBID.Text)
+        myPNDBID = CInt(Me.tbxPNDBID.Text)
         Dim edfrm_Edit As frmEdit
         edfrm_Edit = New frmEdit
-        edfrm_Edit.mySetPosition(myPosition)
+        edfrm_Edit.mySetPosition(myPNDBID)
         edfrm_Edit.ShowDialog()
         ' The record is reloaded only when the editor reports a change, using the ID from the
         ' editor's own box.
         If edfrm_Edit.myEditChange = True Then
-            myPosition = CInt(edfrm_Edit.tbxPNDBID.Text)
+            myPNDBID = CInt(edfrm_Edit.tbxPNDBID.Text)
             Me.MyPNDBDataSet.tblPNDB.Clear()
-            Me.TblPNDBTableAdapter.FillByViewID(MyPNDBDataSet.tblPNDB, myPosition)
+            Me.TblPNDBTableAdapter.FillByViewID(MyPNDBDataSet.tblPNDB, myPNDBID)
             Me.myAllView()
         End If
 
@@ -650,12 +650,12 @@ Public Class frmView
     '(メニュー)画像表示
     Private Sub mnuImageView_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuImageView.Click
         If Me.TblPNDBBindingSource.Count <> 0 Then
-            Dim myPosition As Integer
-            myPosition = CInt(Me.tbxPNDBID.Text)
-            Dim frmView As New frmViewImage
-            frmView.mySetPosition(myPosition)
-            frmView.ShowDialog()
-            frmView.Dispose()
+            Dim myPNDBID As Integer
+            myPNDBID = CInt(Me.tbxPNDBID.Text)
+            Dim frmViewImageX As New frmViewImage
+            frmViewImageX.mySetPosition(myPNDBID)
+            frmViewImageX.ShowDialog()
+            frmViewImageX.Dispose()
         End If
     End Sub
 
@@ -1046,20 +1046,18 @@ Public Class frmView
 
     '(メニュー)データ追加
     Private Sub mnuAddNew_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuAddNew.Click
-        Dim myIDView As Integer
-        myIDView = -60001
         Dim mfrmEdit As New frmEdit
-        mfrmEdit.mySetPosition(myIDView)
+        mfrmEdit.mySetPosition(-60001)
         mfrmEdit.ShowDialog()
 
         ' Nothing is reloaded unless the editor reports a change. The new record's ID is read from
         ' the editor's box.
         If mfrmEdit.myEditChange = True Then
-            Dim myPosition As Integer
-            myPosition = CInt(mfrmEdit.tbxPNDBID.Text)
+            Dim myPNDBID As Integer
+            myPNDBID = CInt(mfrmEdit.tbxPNDBID.Text)
 
             Me.MyPNDBDataSet.tblPNDB.Clear()
-            Me.TblPNDBTableAdapter.FillByViewID(MyPNDBDataSet.tblPNDB, myPosition)
+            Me.TblPNDBTableAdapter.FillByViewID(MyPNDBDataSet.tblPNDB, myPNDBID)
 
             Me.lblRecNum.Text = "(New)"
             Me.myAllView()
