@@ -156,10 +156,9 @@ Public Class frmTagGrid
 
                 Dim i As Integer
                 For i = 0 To myTestDr.Length - 1
-                    Dim tagwork As String = myTestDr(i).Tag1
                     ' Tag1 holds tag IDs each followed by "/", e.g. "00000005/00000007/" becomes
                     ' "00000007/" when 00000005 is removed.
-                    myTestDr(i).Tag1 = Replace(tagwork, myTagID + "/", "")
+                    myTestDr(i).Tag1 = Replace(myTestDr(i).Tag1, myTagID + "/", "")
                 Next
 
                 Me.TblPNDBTableAdapter.Update(CType(Me.MyPNDBDataSet.tblPNDB.GetChanges, myPNDBDataSet.tblPNDBDataTable))

@@ -33,9 +33,8 @@ Public Class frmViewImage
         End If
         Try
             Dim bmp As Bitmap
-            Dim bits As Byte() = curPNDBwm.Picture1
 
-            Using m As New IO.MemoryStream(bits)
+            Using m As New IO.MemoryStream(curPNDBwm.Picture1)
 
                 bmp = New Bitmap(m)
                 myImageW = bmp.Width
