@@ -360,7 +360,7 @@ Public Class frmEdit
         If Not Clipboard.GetDataObject() Is Nothing AndAlso Clipboard.GetDataObject().GetDataPresent(DataFormats.Text) Then
             Dim myCtlMain As TextBox = myFocusedTxb("この項目には貼付できません。")
             If Not myCtlMain Is Nothing Then
-                myCtlMain.SelectedText = Clipboard.GetDataObject().GetData("System.String", True)
+                myCtlMain.SelectedText = Clipboard.GetDataObject().GetData(DataFormats.UnicodeText, True)
             End If
         End If
     End Sub

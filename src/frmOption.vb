@@ -479,7 +479,7 @@ Public Class frmOption
                 End If
             Else
                 ' Replaces the current selection with the clipboard text.
-                myTxb.SelectedText = Clipboard.GetDataObject().GetData("System.String", True)
+                myTxb.SelectedText = Clipboard.GetDataObject().GetData(DataFormats.UnicodeText, True)
             End If
 
 

@@ -951,7 +951,7 @@ Public Class frmPermutation
             myMsg("この項目には貼付できません。")
             Exit Sub
         End If
-        myTxb.SelectedText = Clipboard.GetDataObject.GetData("System.String", True)
+        myTxb.SelectedText = Clipboard.GetDataObject.GetData(DataFormats.UnicodeText, True)
     End Sub
 
     '変換種別変更時の処理

@@ -327,7 +327,7 @@ Public Class frmSearch
                 myMsg("この項目には貼付できません。")
             Else
                 ' クリップボードのデータはテキストと判断する。
-                myTxb.SelectedText = Clipboard.GetDataObject().GetData("System.String", True)
+                myTxb.SelectedText = Clipboard.GetDataObject().GetData(DataFormats.UnicodeText, True)
             End If
         End If
     End Sub

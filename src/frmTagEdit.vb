@@ -382,7 +382,7 @@ Public Class frmTagEdit
                     Me.InputPanel1.Enabled = True
                 End If
             Else
-                myCtlMain.SelectedText = Clipboard.GetDataObject().GetData("System.String", True)
+                myCtlMain.SelectedText = Clipboard.GetDataObject().GetData(DataFormats.UnicodeText, True)
             End If
         End If
     End Sub

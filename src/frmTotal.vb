@@ -380,7 +380,7 @@ Public Class frmTotal
             Else
                 ' クリップボードのデータはテキストと判断する。
                 myTxb.SelectedText = Clipboard.GetDataObject().GetData( _
-                "System.String", True)
+                DataFormats.UnicodeText, True)
             End If
         End If
 

@@ -187,11 +187,11 @@ Public Class EditTests
                     box.Focus()
                     Clipboard.Clear()
                     menus(3).PerformClick()
-                    box.Text = "abc"
+                    box.Text = "タグ"
                     menus(0).PerformClick()
                     seen.Add(box.SelectedText)
                     menus(2).PerformClick()
-                    seen.Add(box.Text & "|" & CStr(Clipboard.GetDataObject().GetData(DataFormats.Text)))
+                    seen.Add(box.Text & "|" & CStr(Clipboard.GetDataObject().GetData(DataFormats.UnicodeText)))
                     menus(3).PerformClick()
                     menus(3).PerformClick()
                     seen.Add(box.Text)
@@ -207,9 +207,9 @@ Public Class EditTests
                                           d.mnuClose.PerformClick()
                                       End Sub),
                     Answer())
-            Assert.Equal({"abc", "|abc", "abcabc", "abc", "|abc", "abcabc"}, seen.ToArray())
+            Assert.Equal({"タグ", "|タグ", "タグタグ", "タグ", "|タグ", "タグタグ"}, seen.ToArray())
             Assert.Equal({"この項目では複写できません。"}, Said.ToArray())
-            Assert.Equal("abcabc", Record(w, 1).Title2)
+            Assert.Equal("タグタグ", Record(w, 1).Title2)
         End Using
     End Sub
 
