@@ -158,10 +158,14 @@ Public Class frmEdit
     '画像表示
     Private Sub myPictureView()
         If myPicture Is Nothing Then Return
-        Using m As New IO.MemoryStream(myPicture), bmp As New Bitmap(m)
-            ' The copy does not depend on stream m, which closes when the Using block ends.
-            pcbPicture.Image = New Bitmap(bmp)
-        End Using
+        Try
+            Using m As New IO.MemoryStream(myPicture), bmp As New Bitmap(m)
+                ' The copy does not depend on stream m, which closes when the Using block ends.
+                pcbPicture.Image = New Bitmap(bmp)
+            End Using
+        Catch ex As Exception
+            myMessage("画像を表示できません。" & vbNewLine & ex.Message)
+        End Try
     End Sub
 
     Private Sub mnuSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSave.Click

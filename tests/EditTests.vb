@@ -70,6 +70,18 @@ Public Class EditTests
     End Sub
 
     <Fact>
+    Public Sub PictureThatCannotBeDrawnIsKeptWithAMessage()
+        Using w As New MainWindow()
+            Dim bad As String = IO.Path.Combine(w.Db.Folder, "bad.img")
+            IO.File.WriteAllBytes(bad, {1, 2, 3})
+            w.Start()
+            w.Click(w.Main.mnuAddNew, Editor(Sub(d) d.btnPicture.PerformClick()), ChooseFile(bad, 2), Answer())
+            Assert.StartsWith("画像を表示できません。", Said.Single())
+            Assert.Equal(New Byte() {1, 2, 3}, Record(w, 1).Picture1)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub EditIsSavedShownAndItsUpdateDateMoves()
         Using w As New MainWindow()
             w.Db.SetOptions(Sub(o) o.DateTime1Auto = "更新時")
